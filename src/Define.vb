@@ -47,6 +47,13 @@ Module Define
     Public Curve_Caption As String
     Public Curve_CommBox As ComboBox
     Public ReadWriteFlag As Byte
+    ''' <summary>
+    ''' Values of ReadWriteFlag: the page loads its values (Read) or stores them (write).
+    ''' </summary>
+    Public Enum ReadWriteSub As Byte
+        Read = 1
+        write = 2
+    End Enum
     Public Const Mode_Version As UShort = 10
     Public CRCL As Byte
     Public CRCH As Byte

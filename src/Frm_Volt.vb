@@ -26,10 +26,10 @@ Public Class Frm_Volt
         '电压
         Me.ComboBox1.Items.Clear()
         ' A value of 0 selects the Chinese list and 1 the English one.
-        If Define.InitValue.Item(1) = CInt(0) Then
+        If Define.InitValue(1) = CInt(0) Then
             Me.ComboBox1.Text = ParaSet.MainsType_C(0)
             Me.ComboBox1.Items.AddRange(ParaSet.MainsType_C)
-        ElseIf Define.InitValue.Item(1) = CInt(1) Then
+        ElseIf Define.InitValue(1) = CInt(1) Then
             Me.ComboBox1.Text = ParaSet.MainsType_E(0)
             Me.ComboBox1.Items.AddRange(ParaSet.MainsType_E)
         End If
@@ -161,7 +161,7 @@ Public Class Frm_Volt
 
     Private Sub Language_Translate()
         ' Only the English setting changes captions, otherwise the designer's Chinese text stays.
-        If Define.InitValue.Item(1) = 1 Then
+        If Define.InitValue(1) = 1 Then
             MyControl1.CNumRightMove = 20
             MyControl2.CNumRightMove = 20
             MyControl5.CNumRightMove = 20

@@ -570,6 +570,83 @@ Module Mod_Def_XY
     End Enum
 
     ''' <summary>
+    ''' Chinese names of the alarm slots 16*N + j (j = 0 to 15), which Initial_Value.AlarmName reads
+    ''' with Enum.GetName; JianKongN is group N. A reserved slot past the first has no member, so its
+    ''' name is Nothing.
+    ''' </summary>
+    Public Enum JianKong1 ' trip group
+        过压跳闸报警 = 0
+        欠压跳闸报警 = 1
+        缺相跳闸报警 = 2
+        逆相序跳闸报警 = 3
+        过频跳闸报警 = 4
+        欠频跳闸报警 = 5
+        过流短延时跳闸 = 6
+        非重要负载1脱扣 = 7
+        过功率跳闸报警 = 8
+        保留 = 9
+        逆功率跳闸报警 = 10
+        过流长延时跳闸 = 11
+        非重要负载2脱扣 = 12
+        非重要负载3脱扣 = 13
+        输入口1跳闸 = 14
+        输入口2跳闸 = 15
+    End Enum
+    Public Enum JianKong2 ' warn group
+        过压警告报警 = 0
+        欠压警告报警 = 1
+        电压分次谐波越限 = 2
+        电压谐波畸变率越限 = 3
+        过频警告报警 = 4
+        欠频警告报警 = 5
+        保留 = 6
+        过流警告 = 7
+        电流分次谐波越限 = 8
+        过功率警告 = 9
+        电流谐波畸变率越限 = 10
+        逆功率警告 = 11
+        过流预报警 = 12
+        输入口1警告 = 14
+        输入口2警告 = 15
+    End Enum
+    Public Enum JianKong3 ' per-phase harmonics
+        电压L1谐波畸变率越限 = 0
+        电压L2谐波畸变率越限 = 1
+        电压L3谐波畸变率越限 = 2
+        电流L1谐波畸变率越限 = 3
+        电流L2谐波畸变率越限 = 4
+        电流L3谐波畸变率越限 = 5
+        电压L1分次谐波越限 = 6
+        电压L2分次谐波越限 = 7
+        电压L3分次谐波越限 = 8
+        电流L1分次谐波越限 = 9
+        电流L2分次谐波越限 = 10
+        电流L3分次谐波越限 = 11
+        保留 = 12
+    End Enum
+    Public Enum JianKong4 ' reserved
+        保留 = 0
+    End Enum
+    Public Enum JianKong5 ' inputs
+        输入口1 = 0
+        输入口2 = 1
+        保留 = 2
+    End Enum
+    Public Enum JianKong6 ' outputs
+        输出口1 = 0
+        输出口2 = 1
+        输出口3 = 2
+        输出口4 = 3
+        保留 = 4
+    End Enum
+    Public Enum JianKong7 ' reserved
+        保留 = 0
+    End Enum
+    Public Enum JianKong8 ' reserved
+        保留 = 0
+    End Enum
+
+    ''' <summary>
     ''' Full Chinese labels for the meter's 180 points, index 0 to 179. Each string begins with its
     ''' own index in three digits, so element i reads "i ...". Inserting or dropping an entry shifts
     ''' every later label onto the wrong point and the prefix no longer matches the position. The

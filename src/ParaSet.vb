@@ -296,6 +296,15 @@ Module ParaSet
         {"闭锁", "警告", "跳闸", "跳闸停机"}
     Public AlarmType_E() As String = New String() _
         {"Block", "Warn", "Trip", "Trip and Shutdown"}
+    ''' <summary>
+    ''' The index of each alarm word in AlarmType_C and AlarmType_E.
+    ''' </summary>
+    Public Enum GetAlarmType
+        Block = 0
+        Warn = 1
+        Trip = 2
+        Trip_and_Stop = 3
+    End Enum
 
     ''' <summary>
     ''' Five actions, 0 to 4. Index 4, Indication, has no counterpart in AlarmType_C.
