@@ -47,6 +47,20 @@ Partial Class Frm_Current
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.MyControl1 = New HMP300.MyControl()
+        Me.MyControl2 = New HMP300.MyControl()
+        Me.MyControl3 = New HMP300.MyControl()
+        Me.MyControl4 = New HMP300.MyControl()
+        Me.MyControl5 = New HMP300.MyControl()
+        Me.MyControl6 = New HMP300.MyControl()
+        Me.MyControl101 = New HMP300.MyControl()
+        Me.MyControl102 = New HMP300.MyControl()
+        Me.MyControl103 = New HMP300.MyControl()
+        Me.MyControl104 = New HMP300.MyControl()
+        Me.MyControl105 = New HMP300.MyControl()
+        Me.MyControl106 = New HMP300.MyControl()
+        Me.MyControl107 = New HMP300.MyControl()
+        Me.MyControl108 = New HMP300.MyControl()
         Me.Panel8.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -94,6 +108,8 @@ Partial Class Frm_Current
         '
         'Panel3
         '
+        Me.Panel3.Controls.Add(Me.MyControl3)
+        Me.Panel3.Controls.Add(Me.MyControl4)
         resources.ApplyResources(Me.Panel3, "Panel3")
         Me.Panel3.Name = "Panel3"
         '
@@ -120,6 +136,8 @@ Partial Class Frm_Current
         '
         'Panel103
         '
+        Me.Panel103.Controls.Add(Me.MyControl106)
+        Me.Panel103.Controls.Add(Me.MyControl105)
         resources.ApplyResources(Me.Panel103, "Panel103")
         Me.Panel103.Name = "Panel103"
         '
@@ -148,6 +166,8 @@ Partial Class Frm_Current
         '
         'Panel102
         '
+        Me.Panel102.Controls.Add(Me.MyControl104)
+        Me.Panel102.Controls.Add(Me.MyControl103)
         resources.ApplyResources(Me.Panel102, "Panel102")
         Me.Panel102.Name = "Panel102"
         '
@@ -176,6 +196,8 @@ Partial Class Frm_Current
         '
         'Panel101
         '
+        Me.Panel101.Controls.Add(Me.MyControl102)
+        Me.Panel101.Controls.Add(Me.MyControl101)
         resources.ApplyResources(Me.Panel101, "Panel101")
         Me.Panel101.Name = "Panel101"
         '
@@ -196,6 +218,8 @@ Partial Class Frm_Current
         '
         'GroupBox6
         '
+        Me.GroupBox6.Controls.Add(Me.MyControl2)
+        Me.GroupBox6.Controls.Add(Me.MyControl1)
         resources.ApplyResources(Me.GroupBox6, "GroupBox6")
         Me.GroupBox6.ForeColor = System.Drawing.Color.Blue
         Me.GroupBox6.Name = "GroupBox6"
@@ -211,6 +235,8 @@ Partial Class Frm_Current
         '
         'Panel104
         '
+        Me.Panel104.Controls.Add(Me.MyControl108)
+        Me.Panel104.Controls.Add(Me.MyControl107)
         resources.ApplyResources(Me.Panel104, "Panel104")
         Me.Panel104.Name = "Panel104"
         '
@@ -233,6 +259,8 @@ Partial Class Frm_Current
         '
         'Panel5
         '
+        Me.Panel5.Controls.Add(Me.MyControl5)
+        Me.Panel5.Controls.Add(Me.MyControl6)
         resources.ApplyResources(Me.Panel5, "Panel5")
         Me.Panel5.Name = "Panel5"
         '
@@ -242,6 +270,300 @@ Partial Class Frm_Current
         Me.CheckBox2.ForeColor = System.Drawing.Color.Blue
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'MyControl1
+        '
+        Me.MyControl1.CName = "额定满载电流"
+        Me.MyControl1.CNTScale = CType(1, Long)
+        Me.MyControl1.CNumIncrement = 1.0R
+        Me.MyControl1.CNumMax = 6000.0R
+        Me.MyControl1.CNumMin = 1.0R
+        Me.MyControl1.CNumPoint = 0.0R
+        Me.MyControl1.CNumRightMove = CType(20, Long)
+        Me.MyControl1.CRange = "(1-6000)A"
+        Me.MyControl1.CRangeRightMove = CType(-17, Long)
+        Me.MyControl1.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl1.CTrackValue = CType(500, Long)
+        Me.MyControl1.CTrackValue_init = 0R
+        Me.MyControl1.CUnit = "A"
+        Me.MyControl1.CUnit_init = "CUnit_init"
+        Me.MyControl1.CView = "CView"
+        Me.MyControl1.CViewStyle = HMP300.MyControl.CVType.正常显示
+        resources.ApplyResources(Me.MyControl1, "MyControl1")
+        Me.MyControl1.Name = "MyControl1"
+        '
+        'MyControl2
+        '
+        Me.MyControl2.CName = "电流互感器变比"
+        Me.MyControl2.CNTScale = CType(1, Long)
+        Me.MyControl2.CNumIncrement = 1.0R
+        Me.MyControl2.CNumMax = 6000.0R
+        Me.MyControl2.CNumMin = 5.0R
+        Me.MyControl2.CNumPoint = 0.0R
+        Me.MyControl2.CNumRightMove = CType(20, Long)
+        Me.MyControl2.CRange = "(5-6000)/5"
+        Me.MyControl2.CRangeRightMove = CType(-17, Long)
+        Me.MyControl2.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl2.CTrackValue = CType(500, Long)
+        Me.MyControl2.CTrackValue_init = 0R
+        Me.MyControl2.CUnit = "/5"
+        Me.MyControl2.CUnit_init = "CUnit_init"
+        Me.MyControl2.CView = "CView"
+        Me.MyControl2.CViewStyle = HMP300.MyControl.CVType.正常显示
+        resources.ApplyResources(Me.MyControl2, "MyControl2")
+        Me.MyControl2.Name = "MyControl2"
+        '
+        'MyControl3
+        '
+        Me.MyControl3.CName = "延时值"
+        Me.MyControl3.CNTScale = CType(1, Long)
+        Me.MyControl3.CNumIncrement = 1.0R
+        Me.MyControl3.CNumMax = 3600.0R
+        Me.MyControl3.CNumMin = 0.0R
+        Me.MyControl3.CNumPoint = 0.0R
+        Me.MyControl3.CNumRightMove = CType(20, Long)
+        Me.MyControl3.CRange = "(0-3600)s"
+        Me.MyControl3.CRangeRightMove = CType(-17, Long)
+        Me.MyControl3.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl3.CTrackValue = CType(0, Long)
+        Me.MyControl3.CTrackValue_init = 0R
+        Me.MyControl3.CUnit = "s"
+        Me.MyControl3.CUnit_init = "A"
+        Me.MyControl3.CView = "CView"
+        Me.MyControl3.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl3, "MyControl3")
+        Me.MyControl3.Name = "MyControl3"
+        '
+        'MyControl4
+        '
+        Me.MyControl4.CName = "阈值"
+        Me.MyControl4.CNTScale = CType(1, Long)
+        Me.MyControl4.CNumIncrement = 1.0R
+        Me.MyControl4.CNumMax = 100.0R
+        Me.MyControl4.CNumMin = 0.0R
+        Me.MyControl4.CNumPoint = 0.0R
+        Me.MyControl4.CNumRightMove = CType(20, Long)
+        Me.MyControl4.CRange = "(0-100)%"
+        Me.MyControl4.CRangeRightMove = CType(-17, Long)
+        Me.MyControl4.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl4.CTrackValue = CType(0, Long)
+        Me.MyControl4.CTrackValue_init = 0R
+        Me.MyControl4.CUnit = "%"
+        Me.MyControl4.CUnit_init = "A"
+        Me.MyControl4.CView = "CView"
+        Me.MyControl4.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl4, "MyControl4")
+        Me.MyControl4.Name = "MyControl4"
+        '
+        'MyControl5
+        '
+        Me.MyControl5.CName = "延时值"
+        Me.MyControl5.CNTScale = CType(1, Long)
+        Me.MyControl5.CNumIncrement = 1.0R
+        Me.MyControl5.CNumMax = 3600.0R
+        Me.MyControl5.CNumMin = 0.0R
+        Me.MyControl5.CNumPoint = 0.0R
+        Me.MyControl5.CNumRightMove = CType(20, Long)
+        Me.MyControl5.CRange = "(0-3600)s"
+        Me.MyControl5.CRangeRightMove = CType(-17, Long)
+        Me.MyControl5.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl5.CTrackValue = CType(0, Long)
+        Me.MyControl5.CTrackValue_init = 0R
+        Me.MyControl5.CUnit = "s"
+        Me.MyControl5.CUnit_init = "A"
+        Me.MyControl5.CView = "CView"
+        Me.MyControl5.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl5, "MyControl5")
+        Me.MyControl5.Name = "MyControl5"
+        '
+        'MyControl6
+        '
+        Me.MyControl6.CName = "阈值"
+        Me.MyControl6.CNTScale = CType(1, Long)
+        Me.MyControl6.CNumIncrement = 1.0R
+        Me.MyControl6.CNumMax = 100.0R
+        Me.MyControl6.CNumMin = 0.0R
+        Me.MyControl6.CNumPoint = 0.0R
+        Me.MyControl6.CNumRightMove = CType(20, Long)
+        Me.MyControl6.CRange = "(0-100)%"
+        Me.MyControl6.CRangeRightMove = CType(-17, Long)
+        Me.MyControl6.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl6.CTrackValue = CType(0, Long)
+        Me.MyControl6.CTrackValue_init = 0R
+        Me.MyControl6.CUnit = "%"
+        Me.MyControl6.CUnit_init = "A"
+        Me.MyControl6.CView = "CView"
+        Me.MyControl6.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl6, "MyControl6")
+        Me.MyControl6.Name = "MyControl6"
+        '
+        'MyControl101
+        '
+        Me.MyControl101.CName = "阈值"
+        Me.MyControl101.CNTScale = CType(1, Long)
+        Me.MyControl101.CNumIncrement = 1.0R
+        Me.MyControl101.CNumMax = 200.0R
+        Me.MyControl101.CNumMin = 0.0R
+        Me.MyControl101.CNumPoint = 0.0R
+        Me.MyControl101.CNumRightMove = CType(20, Long)
+        Me.MyControl101.CRange = "(0-200)%"
+        Me.MyControl101.CRangeRightMove = CType(-17, Long)
+        Me.MyControl101.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl101.CTrackValue = CType(0, Long)
+        Me.MyControl101.CTrackValue_init = 0R
+        Me.MyControl101.CUnit = "%"
+        Me.MyControl101.CUnit_init = "A"
+        Me.MyControl101.CView = "CView"
+        Me.MyControl101.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl101, "MyControl101")
+        Me.MyControl101.Name = "MyControl101"
+        '
+        'MyControl102
+        '
+        Me.MyControl102.CName = "延时值"
+        Me.MyControl102.CNTScale = CType(1, Long)
+        Me.MyControl102.CNumIncrement = 1.0R
+        Me.MyControl102.CNumMax = 3600.0R
+        Me.MyControl102.CNumMin = 0.0R
+        Me.MyControl102.CNumPoint = 0.0R
+        Me.MyControl102.CNumRightMove = CType(20, Long)
+        Me.MyControl102.CRange = "(0-3600)s"
+        Me.MyControl102.CRangeRightMove = CType(-17, Long)
+        Me.MyControl102.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl102.CTrackValue = CType(0, Long)
+        Me.MyControl102.CTrackValue_init = 0R
+        Me.MyControl102.CUnit = "s"
+        Me.MyControl102.CUnit_init = "A"
+        Me.MyControl102.CView = "CView"
+        Me.MyControl102.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl102, "MyControl102")
+        Me.MyControl102.Name = "MyControl102"
+        '
+        'MyControl103
+        '
+        Me.MyControl103.CName = "阈值"
+        Me.MyControl103.CNTScale = CType(1, Long)
+        Me.MyControl103.CNumIncrement = 1.0R
+        Me.MyControl103.CNumMax = 200.0R
+        Me.MyControl103.CNumMin = 0.0R
+        Me.MyControl103.CNumPoint = 0.0R
+        Me.MyControl103.CNumRightMove = CType(20, Long)
+        Me.MyControl103.CRange = "(0-200)%"
+        Me.MyControl103.CRangeRightMove = CType(-17, Long)
+        Me.MyControl103.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl103.CTrackValue = CType(0, Long)
+        Me.MyControl103.CTrackValue_init = 0R
+        Me.MyControl103.CUnit = "%"
+        Me.MyControl103.CUnit_init = "A"
+        Me.MyControl103.CView = "CView"
+        Me.MyControl103.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl103, "MyControl103")
+        Me.MyControl103.Name = "MyControl103"
+        '
+        'MyControl104
+        '
+        Me.MyControl104.CName = "延时值"
+        Me.MyControl104.CNTScale = CType(1, Long)
+        Me.MyControl104.CNumIncrement = 1.0R
+        Me.MyControl104.CNumMax = 3600.0R
+        Me.MyControl104.CNumMin = 0.0R
+        Me.MyControl104.CNumPoint = 0.0R
+        Me.MyControl104.CNumRightMove = CType(20, Long)
+        Me.MyControl104.CRange = "(0-3600)s"
+        Me.MyControl104.CRangeRightMove = CType(-17, Long)
+        Me.MyControl104.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl104.CTrackValue = CType(0, Long)
+        Me.MyControl104.CTrackValue_init = 0R
+        Me.MyControl104.CUnit = "s"
+        Me.MyControl104.CUnit_init = "A"
+        Me.MyControl104.CView = "CView"
+        Me.MyControl104.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl104, "MyControl104")
+        Me.MyControl104.Name = "MyControl104"
+        '
+        'MyControl105
+        '
+        Me.MyControl105.CName = "阈值"
+        Me.MyControl105.CNTScale = CType(1, Long)
+        Me.MyControl105.CNumIncrement = 1.0R
+        Me.MyControl105.CNumMax = 200.0R
+        Me.MyControl105.CNumMin = 0.0R
+        Me.MyControl105.CNumPoint = 0.0R
+        Me.MyControl105.CNumRightMove = CType(20, Long)
+        Me.MyControl105.CRange = "(0-200)%"
+        Me.MyControl105.CRangeRightMove = CType(-17, Long)
+        Me.MyControl105.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl105.CTrackValue = CType(0, Long)
+        Me.MyControl105.CTrackValue_init = 0R
+        Me.MyControl105.CUnit = "%"
+        Me.MyControl105.CUnit_init = "A"
+        Me.MyControl105.CView = "CView"
+        Me.MyControl105.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl105, "MyControl105")
+        Me.MyControl105.Name = "MyControl105"
+        '
+        'MyControl106
+        '
+        Me.MyControl106.CName = "延时值"
+        Me.MyControl106.CNTScale = CType(1, Long)
+        Me.MyControl106.CNumIncrement = 1.0R
+        Me.MyControl106.CNumMax = 3600.0R
+        Me.MyControl106.CNumMin = 0.0R
+        Me.MyControl106.CNumPoint = 0.0R
+        Me.MyControl106.CNumRightMove = CType(20, Long)
+        Me.MyControl106.CRange = "(0-3600)s"
+        Me.MyControl106.CRangeRightMove = CType(-17, Long)
+        Me.MyControl106.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl106.CTrackValue = CType(0, Long)
+        Me.MyControl106.CTrackValue_init = 0R
+        Me.MyControl106.CUnit = "s"
+        Me.MyControl106.CUnit_init = "A"
+        Me.MyControl106.CView = "CView"
+        Me.MyControl106.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl106, "MyControl106")
+        Me.MyControl106.Name = "MyControl106"
+        '
+        'MyControl107
+        '
+        Me.MyControl107.CName = "阈值"
+        Me.MyControl107.CNTScale = CType(1, Long)
+        Me.MyControl107.CNumIncrement = 1.0R
+        Me.MyControl107.CNumMax = 200.0R
+        Me.MyControl107.CNumMin = 0.0R
+        Me.MyControl107.CNumPoint = 0.0R
+        Me.MyControl107.CNumRightMove = CType(20, Long)
+        Me.MyControl107.CRange = "(0-200)%"
+        Me.MyControl107.CRangeRightMove = CType(-17, Long)
+        Me.MyControl107.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl107.CTrackValue = CType(0, Long)
+        Me.MyControl107.CTrackValue_init = 0R
+        Me.MyControl107.CUnit = "%"
+        Me.MyControl107.CUnit_init = "A"
+        Me.MyControl107.CView = "CView"
+        Me.MyControl107.CViewStyle = HMP300.MyControl.CVType.百分比显示
+        resources.ApplyResources(Me.MyControl107, "MyControl107")
+        Me.MyControl107.Name = "MyControl107"
+        '
+        'MyControl108
+        '
+        Me.MyControl108.CName = "延时值"
+        Me.MyControl108.CNTScale = CType(1, Long)
+        Me.MyControl108.CNumIncrement = 1.0R
+        Me.MyControl108.CNumMax = 3600.0R
+        Me.MyControl108.CNumMin = 0.0R
+        Me.MyControl108.CNumPoint = 0.0R
+        Me.MyControl108.CNumRightMove = CType(20, Long)
+        Me.MyControl108.CRange = "(0-3600)s"
+        Me.MyControl108.CRangeRightMove = CType(-17, Long)
+        Me.MyControl108.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl108.CTrackValue = CType(0, Long)
+        Me.MyControl108.CTrackValue_init = 0R
+        Me.MyControl108.CUnit = "s"
+        Me.MyControl108.CUnit_init = "A"
+        Me.MyControl108.CView = "CView"
+        Me.MyControl108.CViewStyle = HMP300.MyControl.CVType.显示时间
+        resources.ApplyResources(Me.MyControl108, "MyControl108")
+        Me.MyControl108.Name = "MyControl108"
         '
         'Frm_Current
         '

@@ -156,7 +156,7 @@ Public Class Frm_Current
     ''' <summary>
     ''' Passes a changed rated current on as the base of the threshold controls.
     ''' </summary>
-    Private Sub MyControl1_myTrackBar1_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyControl1_myTrackBar1_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyControl1.myTrackBar1_ValueChange
         MyControl101.CTrackValue_init = MyControl1.CTrackValue
         MyControl103.CTrackValue_init = MyControl1.CTrackValue
         MyControl105.CTrackValue_init = MyControl1.CTrackValue

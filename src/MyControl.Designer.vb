@@ -36,47 +36,46 @@ Partial Class MyControl
         '
         Me.LblName.Location = New System.Drawing.Point(2, 7)
         Me.LblName.Name = "LblName"
-        Me.LblName.Size = New System.Drawing.Size(118, 18)
+        Me.LblName.Size = New System.Drawing.Size(108, 18)
         Me.LblName.TabIndex = 0
         Me.LblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'myTrackBar1
         '
         Me.myTrackBar1.AutoSize = False
-        Me.myTrackBar1.Location = New System.Drawing.Point(140, 2)
+        Me.myTrackBar1.Location = New System.Drawing.Point(128, 2)
         Me.myTrackBar1.Name = "myTrackBar1"
-        Me.myTrackBar1.Size = New System.Drawing.Size(120, 26)
+        Me.myTrackBar1.Size = New System.Drawing.Size(100, 26)
         Me.myTrackBar1.TabIndex = 1
         Me.myTrackBar1.TickStyle = System.Windows.Forms.TickStyle.None
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(262, 5)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(232, 5)
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(64, 21)
+        Me.NumericUpDown1.Size = New System.Drawing.Size(62, 21)
         Me.NumericUpDown1.TabIndex = 2
-        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LblUnit
         '
-        Me.LblUnit.Location = New System.Drawing.Point(328, 7)
+        Me.LblUnit.Location = New System.Drawing.Point(296, 7)
         Me.LblUnit.Name = "LblUnit"
-        Me.LblUnit.Size = New System.Drawing.Size(28, 18)
+        Me.LblUnit.Size = New System.Drawing.Size(26, 18)
         Me.LblUnit.TabIndex = 3
         '
         'LblRange
         '
-        Me.LblRange.Location = New System.Drawing.Point(375, 7)
+        Me.LblRange.Location = New System.Drawing.Point(362, 7)
         Me.LblRange.Name = "LblRange"
-        Me.LblRange.Size = New System.Drawing.Size(84, 18)
+        Me.LblRange.Size = New System.Drawing.Size(80, 18)
         Me.LblRange.TabIndex = 4
         '
         'LblView
         '
         Me.LblView.ForeColor = System.Drawing.Color.Sienna
-        Me.LblView.Location = New System.Drawing.Point(462, 7)
+        Me.LblView.Location = New System.Drawing.Point(434, 7)
         Me.LblView.Name = "LblView"
-        Me.LblView.Size = New System.Drawing.Size(90, 18)
+        Me.LblView.Size = New System.Drawing.Size(78, 18)
         Me.LblView.TabIndex = 5
         '
         'MyControl
@@ -88,7 +87,7 @@ Partial Class MyControl
         Me.Controls.Add(Me.myTrackBar1)
         Me.Controls.Add(Me.LblName)
         Me.Name = "MyControl"
-        Me.Size = New System.Drawing.Size(555, 30)
+        Me.Size = New System.Drawing.Size(514, 30)
         CType(Me.myTrackBar1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

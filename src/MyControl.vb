@@ -13,9 +13,9 @@ Public Class MyControl
     Public Event myTrackBar1_ValueChange(ByVal sender As Object, ByVal e As System.EventArgs)
 
     ' Places of the number box, the range text and the track bar before the *RightMove offsets.
-    Private Const NumLeft As Integer = 262
-    Private Const RangeLeft As Integer = 375
-    Private Const TrackLeft As Integer = 140
+    Private Const NumLeft As Integer = 232
+    Private Const RangeLeft As Integer = 362
+    Private Const TrackLeft As Integer = 128
 
     Private mValue As Long
     Private mNumMin As Double = 0
