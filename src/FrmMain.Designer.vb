@@ -175,7 +175,7 @@ Partial Class FrmMain
         '
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.ReadOnly = True
-        Me.ToolStripTextBox4.Size = New System.Drawing.Size(160, 25)
+        Me.ToolStripTextBox4.Size = New System.Drawing.Size(200, 25)
         Me.ToolStripTextBox4.Visible = False
         '
         'StatusStrip1
