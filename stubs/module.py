@@ -6,7 +6,7 @@ It makes a pseudo-terminal, links LINK to it and answers Modbus RTU requests the
 function 3 reads registers, 6 writes one register and 5 records one coil; both echo the request.
 The address byte of a request is echoed whatever it is; a request with a bad CRC gets no answer.
 Every register starts at 0 unless given as ADDRESS=VALUE; writes last while it runs.
-It prints one line for each request it served.
+It prints one line for each request it served: the address byte, then what it did.
 """
 import os
 import pty
@@ -35,15 +35,15 @@ def serve(frame, registers, coils):
     if fn == 3:
         data = b"".join((registers.get(start + i, 0) & 0xFFFF).to_bytes(2, "big") for i in range(value))
         body = bytes([frame[0], 3, len(data) & 0xFF]) + data
-        print(f"read {start} count {value}", flush=True)
+        print(f"{frame[0]}: read {start} count {value}", flush=True)
         return body + crc16(body)
     if fn == 6:
         registers[start] = value
-        print(f"write {start} = {value}", flush=True)
+        print(f"{frame[0]}: write {start} = {value}", flush=True)
         return frame
     if fn == 5:
         coils[start] = value
-        print(f"coil {start} = {value:#06x}", flush=True)
+        print(f"{frame[0]}: coil {start} = {value:#06x}", flush=True)
         return frame
     return None
 

@@ -37,6 +37,9 @@ End Class
 ''' </summary>
 Friend Module TestState
     Public Const Port As String = "/tmp/ttyHMP300T"
+    Public Const SilentPort As String = "/tmp/ttyHMP300TS"
+    Public Const ModuleLog As String = "/tmp/hmp300-test-module.log"
+    Public Const UsbLog As String = "/tmp/hmp300-test-usb.log"
 
     Public ReadOnly Property Main() As FrmMain
         Get
@@ -64,4 +67,34 @@ Friend Module TestState
             Threading.Thread.Sleep(5)
         End While
     End Sub
+
+    ''' <summary>Opens the main window as the start does, with the poll timer stopped.</summary>
+    Public Sub ShowMain(Optional ByVal Language As String = "0")
+        HMP300.My.MySettings.Default.Languange = Language
+        Main.Show()
+        Main.TmrMain.Enabled = False
+        ComCmd = New Cmd()
+        WorkNum = 0
+        CancelFlag = 1
+        Com_Err = False
+    End Sub
+
+    ''' <summary>A module register, read through the program's own ReadWriteData.</summary>
+    Public Function Register(ByVal Address As UShort) As UShort
+        Assert.True(ReadWriteData(0, 3, Address, 1))
+        Return InData(0)
+    End Function
+
+    Public Sub SetRegister(ByVal Address As UShort, ByVal Value As UShort)
+        Assert.True(ReadWriteData(0, 6, Address, Value))
+    End Sub
+
+    ''' <summary>The lines a module stand-in printed since Mark was taken.</summary>
+    Public Function LogSince(ByVal Log As String, ByVal Mark As Integer) As String()
+        Return IO.File.ReadAllLines(Log).Skip(Mark).ToArray()
+    End Function
+
+    Public Function LogMark(ByVal Log As String) As Integer
+        Return IO.File.ReadAllLines(Log).Length
+    End Function
 End Module

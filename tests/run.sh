@@ -9,8 +9,11 @@ out=tests/bin/Debug/net48
 cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/* "$out"/
 python3 stubs/module.py /tmp/ttyHMP300T 73=0 74=30 > /tmp/hmp300-test-module.log &
 python3 stubs/module.py /tmp/ttyHMP300TU 73=0 74=30 > /tmp/hmp300-test-usb.log &
-trap 'kill $(jobs -p) 2>/dev/null' EXIT
+python3 stubs/module.py /tmp/ttyHMP300TS > /dev/null &
+silent=$!
+trap 'kill -9 $(jobs -p) 2>/dev/null' EXIT
 sleep 1
+kill -STOP $silent # a module that never answers
 HMP300_USB=/tmp/ttyHMP300TU LD_PRELOAD="$PWD/stubs/serial_shim.so" MONO_IOMAP=all \
   xvfb-run -a -s "-screen 0 1400x900x24" mono "$out/xunit.console.exe" "$out/HMP300.Tests.dll" -parallel none -noshadow "$@" | tee /tmp/hmp300-tests.log
 rc=${PIPESTATUS[0]}
