@@ -59,19 +59,17 @@ Public Class ModuleTests
         Using Boxes As New MsgBoxAnswer()
             Connect()
             SetRegister(1001, 400)
-            SetRegister(1002, 0)
             ComCmd.RConfig = True
             WorkNum = 4
             Module_Main()
-            ' The module changes a slot the page leaves alone; the write must not put it back.
-            SetRegister(1002, 1)
             CType(Main.fr, Frm_Volt).MyControl1.CTrackValue = 430
+            Dim Mark As Integer = LogMark(ModuleLog)
             ComCmd.WConfig = True
             WorkNum = 5
             Module_Main()
             Assert.Contains(Info(ParaSet.info_Text.模块配置写入完成), Boxes.Texts)
+            Assert.Equal({"0: write 1001 = 430"}, LogSince(ModuleLog, Mark).Where(Function(l) l.Contains("write")))
             Assert.Equal(430, Register(1001))
-            Assert.Equal(1, Register(1002))
             Assert.Equal(430, ModConfig(1))
             Main.Close()
         End Using
