@@ -173,6 +173,7 @@ Partial Class FrmMain
         '
         'ToolStripTextBox4
         '
+        Me.ToolStripTextBox4.AutoSize = False
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.ReadOnly = True
         Me.ToolStripTextBox4.Size = New System.Drawing.Size(200, 25)

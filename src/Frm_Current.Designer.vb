@@ -271,27 +271,6 @@ Partial Class Frm_Current
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
-        'MyControl1
-        '
-        Me.MyControl1.CName = "额定满载电流"
-        Me.MyControl1.CNTScale = CType(1, Long)
-        Me.MyControl1.CNumIncrement = 1.0R
-        Me.MyControl1.CNumMax = 6000.0R
-        Me.MyControl1.CNumMin = 1.0R
-        Me.MyControl1.CNumPoint = 0.0R
-        Me.MyControl1.CNumRightMove = CType(20, Long)
-        Me.MyControl1.CRange = "(1-6000)A"
-        Me.MyControl1.CRangeRightMove = CType(-17, Long)
-        Me.MyControl1.CTrackBarRightMove = CType(-18, Long)
-        Me.MyControl1.CTrackValue = CType(500, Long)
-        Me.MyControl1.CTrackValue_init = 0R
-        Me.MyControl1.CUnit = "A"
-        Me.MyControl1.CUnit_init = "CUnit_init"
-        Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = HMP300.MyControl.CVType.正常显示
-        resources.ApplyResources(Me.MyControl1, "MyControl1")
-        Me.MyControl1.Name = "MyControl1"
-        '
         'MyControl2
         '
         Me.MyControl2.CName = "电流互感器变比"
@@ -564,6 +543,27 @@ Partial Class Frm_Current
         Me.MyControl108.CViewStyle = HMP300.MyControl.CVType.显示时间
         resources.ApplyResources(Me.MyControl108, "MyControl108")
         Me.MyControl108.Name = "MyControl108"
+        '
+        'MyControl1
+        '
+        Me.MyControl1.CName = "额定满载电流"
+        Me.MyControl1.CNTScale = CType(1, Long)
+        Me.MyControl1.CNumIncrement = 1.0R
+        Me.MyControl1.CNumMax = 6000.0R
+        Me.MyControl1.CNumMin = 1.0R
+        Me.MyControl1.CNumPoint = 0.0R
+        Me.MyControl1.CNumRightMove = CType(20, Long)
+        Me.MyControl1.CRange = "(1-6000)A"
+        Me.MyControl1.CRangeRightMove = CType(-17, Long)
+        Me.MyControl1.CTrackBarRightMove = CType(-18, Long)
+        Me.MyControl1.CTrackValue = CType(500, Long)
+        Me.MyControl1.CTrackValue_init = 0R
+        Me.MyControl1.CUnit = "A"
+        Me.MyControl1.CUnit_init = "CUnit_init"
+        Me.MyControl1.CView = "CView"
+        Me.MyControl1.CViewStyle = HMP300.MyControl.CVType.正常显示
+        resources.ApplyResources(Me.MyControl1, "MyControl1")
+        Me.MyControl1.Name = "MyControl1"
         '
         'Frm_Current
         '

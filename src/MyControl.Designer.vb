@@ -36,16 +36,16 @@ Partial Class MyControl
         '
         Me.LblName.Location = New System.Drawing.Point(2, 7)
         Me.LblName.Name = "LblName"
-        Me.LblName.Size = New System.Drawing.Size(108, 18)
+        Me.LblName.Size = New System.Drawing.Size(140, 18)
         Me.LblName.TabIndex = 0
         Me.LblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'myTrackBar1
         '
         Me.myTrackBar1.AutoSize = False
-        Me.myTrackBar1.Location = New System.Drawing.Point(128, 2)
+        Me.myTrackBar1.Location = New System.Drawing.Point(160, 2)
         Me.myTrackBar1.Name = "myTrackBar1"
-        Me.myTrackBar1.Size = New System.Drawing.Size(100, 26)
+        Me.myTrackBar1.Size = New System.Drawing.Size(86, 26)
         Me.myTrackBar1.TabIndex = 1
         Me.myTrackBar1.TickStyle = System.Windows.Forms.TickStyle.None
         '

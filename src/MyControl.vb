@@ -15,7 +15,7 @@ Public Class MyControl
     ' Places of the number box, the range text and the track bar before the *RightMove offsets.
     Private Const NumLeft As Integer = 232
     Private Const RangeLeft As Integer = 362
-    Private Const TrackLeft As Integer = 128
+    Private Const TrackLeft As Integer = 160
 
     Private mValue As Long
     Private mNumMin As Double = 0
