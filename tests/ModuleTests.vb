@@ -14,6 +14,13 @@ Public Class ModuleTests
         Assert.Equal(2, WorkNum)
     End Sub
 
+    ''' <summary>Read Config as the button asks for it: step 5 on the next poll.</summary>
+    Private Sub ReadConfiguration()
+        ComCmd.RConfig = True
+        WorkNum = 4
+        Module_Main()
+    End Sub
+
     <Fact>
     Public Sub ConnectAndPoll_FillsConfigurationLiveValuesAndTitle()
         Using New MsgBoxAnswer()
@@ -25,6 +32,7 @@ Public Class ModuleTests
             SetRegister(150, 77)
             Module_Main()
             Assert.Equal(415, ModConfig(1))
+            Assert.Equal("9600", InitValue(3))
             Module_Main()
             Assert.Equal(77, RealTimeData(150))
             Assert.Equal(30, RealTimeData(74))
@@ -43,9 +51,7 @@ Public Class ModuleTests
         Using Boxes As New MsgBoxAnswer()
             Connect()
             SetRegister(1001, 420)
-            ComCmd.RConfig = True
-            WorkNum = 4
-            Module_Main()
+            ReadConfiguration()
             Assert.Equal(420, IndataConfig(1))
             Assert.Equal(420, CType(Main.fr, Frm_Volt).MyControl1.CTrackValue)
             Assert.Contains(Info(ParaSet.info_Text.读取配置完成), Boxes.Texts)
@@ -59,9 +65,7 @@ Public Class ModuleTests
         Using Boxes As New MsgBoxAnswer()
             Connect()
             SetRegister(1001, 400)
-            ComCmd.RConfig = True
-            WorkNum = 4
-            Module_Main()
+            ReadConfiguration()
             CType(Main.fr, Frm_Volt).MyControl1.CTrackValue = 430
             Dim Mark As Integer = LogMark(ModuleLog)
             ComCmd.WConfig = True
