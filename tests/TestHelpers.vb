@@ -50,6 +50,11 @@ Friend Module TestState
     Public Sub Fresh(Optional ByVal Language As String = "0")
         HMP300.My.MySettings.Default.Languange = Language
         Works()
+        StopPolling()
+    End Sub
+
+    ''' <summary>Stops the poll timer and clears what an earlier test left of a command.</summary>
+    Private Sub StopPolling()
         Main.TmrMain.Enabled = False
         ComCmd = New Cmd()
         WorkNum = 0
@@ -72,11 +77,7 @@ Friend Module TestState
     Public Sub ShowMain(Optional ByVal Language As String = "0")
         HMP300.My.MySettings.Default.Languange = Language
         Main.Show()
-        Main.TmrMain.Enabled = False
-        ComCmd = New Cmd()
-        WorkNum = 0
-        CancelFlag = 1
-        Com_Err = False
+        StopPolling()
     End Sub
 
     ''' <summary>A module register, read through the program's own ReadWriteData.</summary>
