@@ -72,45 +72,65 @@ L0:
                 If RealTimeData(74) < 20 Then
                     If ReadWriteData(ModAddr, 3, 1200, 39) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 30
+                    Else
+                        Exit Function
                     End If
                 Else
                     If ReadWriteData(ModAddr, 3, 1200, 54) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 30
+                    Else
+                        Exit Function
                     End If
                 End If
                 If ReadWriteData(ModAddr, 3, 1100, 16) Then
                     If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 40
+                Else
+                    Exit Function
                 End If
                 If RealTimeData(74) < 18 Then
                     If ReadWriteData(ModAddr, 3, 1400, 16) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 60
+                    Else
+                        Exit Function
                     End If
                 ElseIf RealTimeData(74) < 30 Then
                     If ReadWriteData(ModAddr, 3, 1400, 30) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 60
+                    Else
+                        Exit Function
                     End If
                 Else
                     If ReadWriteData(ModAddr, 3, 1400, 34) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 60
+                    Else
+                        Exit Function
                     End If
                 End If
 
                 If ReadWriteData(ModAddr, 3, 1300, 12) Then
                     If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 70
+                Else
+                    Exit Function
                 End If
 
                 If ReadWriteData(ModAddr, 3, 1600, 12) Then
                     If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 80
+                Else
+                    Exit Function
                 End If
                 If ReadWriteData(ModAddr, 3, 3000, 40) Then
                     If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 85
 
+                Else
+                    Exit Function
                 End If
 
                 If (RealTimeData(74) >= 14) Or (RealTimeData(73) = 360) Then
                     If ReadWriteData(ModAddr, 3, 4700, 120) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
 
+                    Else
+                        Exit Function
                     End If
                 End If
 
@@ -299,7 +319,7 @@ L0:
                 If Success Then Exit Do
                 If RetryNum <= 1 Then Exit Do Else RetryNum -= 1
             Loop
-            If (DataLeng > MaxNum) And (FunNum <> 1) And (FunNum <> 5) And (FunNum <> 6) Then  ''大于最大寄存器个数，手动循环
+            If Success And (DataLeng > MaxNum) And (FunNum <> 1) And (FunNum <> 5) And (FunNum <> 6) Then  ''大于最大寄存器个数，手动循环
                 Num1 += MaxNum
                 DataLeng -= MaxNum
                 ByteNum = 0
@@ -1023,6 +1043,7 @@ L1:
         Catch
             Com.DropDownWidth = DropDownWidth
         End Try
+        cboGraphics.Dispose()
     End Sub
 #End Region
 End Module

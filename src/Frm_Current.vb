@@ -85,6 +85,7 @@ Public Class Frm_Current
             CheckBox1.Checked = (Define.IndataConfig(Start_Add + 33) <> 0)
 
             CheckBox2.Checked = (Define.IndataConfig(Start_Add + 36) <> 0)
+            MyControl6.CTrackValue_init = MyControl1.CTrackValue
             MyControl6.CTrackValue = Define.IndataConfig(Start_Add + 37)
             MyControl5.CTrackValue = Define.IndataConfig(Start_Add + 38)
 

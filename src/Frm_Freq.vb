@@ -55,6 +55,7 @@ Public Class Frm_Freq
             MyControl103.CTrackValue_init = Format(MyControl1.CTrackValue / 10, "0.0")
             MyControl105.CTrackValue_init = Format(MyControl1.CTrackValue / 10, "0.0")
             MyControl107.CTrackValue_init = Format(MyControl1.CTrackValue / 10, "0.0")
+            MyControl3.CTrackValue_init = Format(MyControl1.CTrackValue / 10, "0.0")
             MyControl101.CTrackValue = IndataConfig(Start_Add + 2)
             MyControl102.CTrackValue = IndataConfig(Start_Add + 3)
             MyControl103.CTrackValue = IndataConfig(Start_Add + 5)

@@ -110,6 +110,7 @@ Public Class Frm_Volt
             CheckBox4.Checked = Define.IndataConfig(Start_Add + 21) <> 0
 
             CheckBox5.Checked = Define.IndataConfig(Start_Add + 24) <> 0
+            MyControl9.CTrackValue_init = CDbl(Format(MyControl1.CTrackValue, "0"))
             MyControl9.CTrackValue = Define.IndataConfig(Start_Add + 25)
             MyControl8.CTrackValue = Define.IndataConfig(Start_Add + 26)
         Catch Ex As Exception

@@ -489,10 +489,10 @@ Module ParaSet
     '2009/8
     Public DisCurve As Curve
 
-    '0~7
+    '0~11
     Public EngState_C() As String = New String() _
         {"待机", "起动输出", "起动等待", "带载稳定", "等待带载", "瞬态故障", "正常运行", _
-         "停机等待"}
+         "停机等待", "停机怠速", "得电停机", "等待停稳", "停机失败"}
     '0~11
     Public EngState_E() As String = New String() _
         {"Standby", "Crank", "Crank Wait", "Loading Stable", "Wait For Load", _
@@ -543,7 +543,7 @@ Module ParaSet
     'GBC added
     Public ATSState_E() As String = New String() _
         {"Wait For Close", "Closing", "Wait For Closed", "Closed", _
-         "Wait For Opened", "Opening", "Wait For Opened", "Opened"}
+         "Wait For Open", "Opening", "Wait For Opened", "Opened"}
 
     ''' <summary>
     ''' The leading digit in each string equals its index, 0 to 6.
@@ -553,7 +553,7 @@ Module ParaSet
          "4 消音按键", "5 机旁模式按键", "6 遥控模式按键"}
 
     Public Key_Output_E() As String = New String() _
-        {"0 No Used", "1 Start Key", "2 Stop Key", "3 Closed Key", _
+        {"0 No Used", "1 Start Key", "2 Stop Key", "3 Reset Key", _
          "4 Silencer Key", "5 Locale Mode Key", "6 Remote Mode Key"}
 
     ''' <summary>

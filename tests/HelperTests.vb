@@ -71,6 +71,8 @@ Public Class HelperTests
         InitValue(1) = "1"
         Assert.Equal({"01 User Defined", "Gen Closed", "Common Alarm", "Not Used"}, {Get_Input_String(134, 1), EventLogName(0, 4), OutItemStr(1), DInItemStr(99)})
         InitValue(1) = "0"
+        Assert.Equal(EngState_E.Length, EngState_C.Length)
+        Assert.Equal("3 Reset Key", Key_Output_E(3))
     End Sub
 
     Private Shared Function Colour(ByVal Picture As Image) As Integer

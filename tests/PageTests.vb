@@ -27,6 +27,12 @@ Public Class PageTests
             Page.Close()
             Assert.Equal(9, IndataConfig(7))
             Assert.Equal(1, IndataConfig(18))
+            ' A rated voltage equal to the control's start value raises no change.
+            IndataConfig(1) = 30 : IndataConfig(25) = 50
+            Page = New Frm_Volt()
+            Page.Show()
+            Assert.Equal("15V", Page.MyControl9.CView)
+            Page.Close()
         End Using
     End Sub
 
