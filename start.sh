@@ -9,7 +9,7 @@ dotnet build src/HMP300.vbproj -nologo -v q
 # A plausible module: model code 0, firmware level 30, live harmonics, and a configuration that
 # differs from the program's defaults (rated 410 V, 60 Hz, CT 600/5, rated current 800 A).
 regs="73=0 74=30 63=31 64=28 65=35 66=52 67=47 68=60"
-for i in $(seq 92 181); do regs="$regs $i=$(( (i * 37) % 120 ))"; done
+for i in $(seq 90 179); do regs="$regs $i=$(( (i * 37) % 120 ))"; done
 block() { local a=$1; shift; for v in "$@"; do regs="$regs $a=$v"; a=$((a + 1)); done; }
 block 1000 0 410 0 100 100 1 115 3 1 120 2 1 84 3 1 80 2 0 0 60 90 0 5 2 0 3 2
 block 1200 600 800 276 200 0 1 110 0 100 36 1 114 0 20 36 1 110 3 1 114 2 1 20 3 1 30 2 1 100 0 30 36 0 0 5 2 0 3 2 5
