@@ -12,7 +12,7 @@ Public Class Frm_Current
     ''' controls and 2 stores the controls into the table. The flag is reset to 0 so a later toggle
     ''' does not repeat the transfer.
     ''' </summary>
-    Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_Current_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Define.ReadWriteFlag = 1 Then
             ReadValue()
         ElseIf Define.ReadWriteFlag = 2 Then
@@ -21,13 +21,13 @@ Public Class Frm_Current
         Define.ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_Load_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Current_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing always writes the current control values back, so edits reach the table without
         ' a separate save.
         WriteValue()
     End Sub
 
-    Private Sub Frm_Load_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Current_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Language_Translate()
         ReadValue()

@@ -5,7 +5,7 @@ Public Class Frm_Freq
     ''' </summary>
     Private Start_Add As Integer = 81
 
-    Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_Freq_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' ReadWriteFlag 1 reloads the controls and 2 stores them. It is reset to 0 so a later
         ' enable change does not repeat the transfer.
         If ReadWriteFlag = 1 Then
@@ -16,12 +16,12 @@ Public Class Frm_Freq
         ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_Load_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Freq_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Edits are written back to IndataConfig when the form closes.
         WriteValue()
     End Sub
 
-    Private Sub Frm_Load_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Freq_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Language_Translate()
         ReadValue()
     End Sub

@@ -6,7 +6,7 @@ Public Class Frm_NonEssential
     ''' </summary>
     Dim Start_Add As Integer = 27
 
-    Private Sub Frm_Load_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_NonEssential_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If ReadWriteFlag = ReadWriteSub.Read Then
             ReadValue()
         ElseIf ReadWriteFlag = ReadWriteSub.write Then
@@ -19,11 +19,11 @@ Public Class Frm_NonEssential
     ''' <summary>
     ''' Closing always writes back, even when nothing changed.
     ''' </summary>
-    Private Sub Frm_Load_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_NonEssential_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
-    Private Sub Frm_Load_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_NonEssential_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Language_Translate()
         ReadValue()
     End Sub

@@ -3,8 +3,8 @@ Public Class Frm_Volt
     ''' Base offset of this page's slots in the shared table. Slots 0 through 26 are used.
     ''' </summary>
     Private Start_Add As Integer = 0
-#Region "窗体  Frm_Gens"
-    Private Sub Frm_Gens_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+#Region "窗体  Frm_Volt"
+    Private Sub Frm_Volt_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
 
         ' The handler runs whenever Enabled changes, in either direction. Flag 1 loads the table
         ' and flag 2 saves the controls. Clearing the flag afterwards means the next change does
@@ -17,12 +17,12 @@ Public Class Frm_Volt
         Define.ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_Gens_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Volt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing always saves the current control values into the table.
         WriteValue()
     End Sub
 
-    Private Sub Frm_Gens_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Frm_Volt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         '电压
         Me.ComboBox1.Items.Clear()
         ' A value of 0 selects the Chinese list and 1 the English one.
