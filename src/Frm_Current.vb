@@ -13,9 +13,9 @@ Public Class Frm_Current
     ''' does not repeat the transfer.
     ''' </summary>
     Private Sub Frm_Current_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
-        If Define.ReadWriteFlag = 1 Then
+        If Define.ReadWriteFlag = ReadWriteSub.Read Then
             ReadValue()
-        ElseIf Define.ReadWriteFlag = 2 Then
+        ElseIf Define.ReadWriteFlag = ReadWriteSub.write Then
             WriteValue()
         End If
         Define.ReadWriteFlag = 0

@@ -8,9 +8,9 @@ Public Class Frm_Freq
     Private Sub Frm_Freq_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' ReadWriteFlag 1 reloads the controls and 2 stores them. It is reset to 0 so a later
         ' enable change does not repeat the transfer.
-        If ReadWriteFlag = 1 Then
+        If ReadWriteFlag = ReadWriteSub.Read Then
             ReadValue()
-        ElseIf ReadWriteFlag = 2 Then
+        ElseIf ReadWriteFlag = ReadWriteSub.write Then
             WriteValue()
         End If
         ReadWriteFlag = 0

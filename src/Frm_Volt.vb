@@ -9,9 +9,9 @@ Public Class Frm_Volt
         ' The handler runs whenever Enabled changes, in either direction. Flag 1 loads the table
         ' and flag 2 saves the controls. Clearing the flag afterwards means the next change does
         ' nothing unless the flag is set again.
-        If Define.ReadWriteFlag = 1 Then
+        If Define.ReadWriteFlag = ReadWriteSub.Read Then
             ReadValue()
-        ElseIf Define.ReadWriteFlag = 2 Then
+        ElseIf Define.ReadWriteFlag = ReadWriteSub.write Then
             WriteValue()
         End If
         Define.ReadWriteFlag = 0

@@ -71,7 +71,7 @@ Module MainF
     Public Function ReadConfig() As Boolean
         ReadConfig = False
         If Com_Hold Then Exit Function
-        ReadWriteFlag = 1
+        ReadWriteFlag = ReadWriteSub.Read
         If Not ReadModConfig() Then
             MsgBox(Info(ParaSet.info_Text.读取数据失败), MsgBoxStyle.Critical)
         Else
@@ -382,7 +382,7 @@ Module MainF
                         ' IndataConfig is made equal to the values just read, so a following write
                         ' sends nothing until something is edited.
                         InData.CopyTo(IndataConfig, 0)
-                        ReadWriteFlag = 1
+                        ReadWriteFlag = ReadWriteSub.Read
                         FrmMain.fr.Enabled = False
                         FrmMain.fr.Enabled = True
                         FrmMain.TreeLanguage()
@@ -430,7 +430,7 @@ Module MainF
                         FrmMain.ToolStripProgressBar1.Visible = True
                         FrmMain.Button1.Text = IIf(InitValue(1) = 1, "Cancel", "取消")
                         FrmMain.Button1.Visible = True
-                        ReadWriteFlag = 2
+                        ReadWriteFlag = ReadWriteSub.write
                         FrmMain.fr.Enabled = False
                         FrmMain.fr.Enabled = True
                         ' The edited strings must be packed into IndataConfig before WriteConfig
