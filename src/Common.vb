@@ -66,7 +66,7 @@ L0:
 
         If OpenCom() = False Then Exit Function
 
-        If InitValue(0) = "HMP300-2" Or InitValue(0) = "JNPDJCA/JNPDJCB" Then
+        If InitValue(0) = MODULE_STR Or InitValue(0) = MODULE_EX Then
             If ReadWriteData(ModAddr, 3, 1000, 27) Then
                 If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 20
                 If RealTimeData(74) < 20 Then
@@ -125,7 +125,7 @@ L0:
                     Exit Function
                 End If
 
-                If (RealTimeData(74) >= 14) Or (RealTimeData(73) = 360) Then
+                If (RealTimeData(74) >= 14) Or (RealTimeData(73) = MODULE_TYPE_EX) Then
                     If ReadWriteData(ModAddr, 3, 4700, 120) Then
                         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
 
@@ -289,19 +289,19 @@ L0:
                             Case 1000
                                 BeforeLen = 0
                             Case 1200
-                                BeforeLen = 27
+                                BeforeLen = CONFIG_PY1
                             Case 1100
-                                BeforeLen = 81
+                                BeforeLen = CONFIG_PY2
                             Case 1400
-                                BeforeLen = 97
+                                BeforeLen = CONFIG_PY4
                             Case 1300
-                                BeforeLen = 131
+                                BeforeLen = CONFIG_PY5
                             Case 1600
-                                BeforeLen = 143
+                                BeforeLen = CONFIG_PY6
                             Case 3000
-                                BeforeLen = 155
+                                BeforeLen = CONFIG_PY7
                             Case 4700
-                                BeforeLen = 195
+                                BeforeLen = CONFIG_PY8
                             Case Else
                                 ReDim Preserve InData(0 To ByteNum - 1 + Num1)
                                 BeforeLen = 0
@@ -711,7 +711,7 @@ L1:
 
 
         '软件名称
-        InitValue(0) = "HMP300-2"
+        InitValue(0) = MODULE_STR
         '语言
         InitValue(1) = IIf(My.Settings.Languange = "", "0", My.Settings.Languange)
         '端口
@@ -731,7 +731,7 @@ L1:
     '函数名称: SaveConfig
     '函数功能: 将键盘和波特率的设置保存到配置文件中
     Sub SaveConfig()
-        My.Settings.ModName = "HMP300-2"
+        My.Settings.ModName = MODULE_STR
         '保存语言
         My.Settings.Languange = InitValue(1)
         '保存端口

@@ -4,7 +4,7 @@ Public Class Frm_Current
     ''' Base index of this form's block in Define.IndataConfig; every offset below is relative to
     ''' it. For example, rated current sits at 27 + 1 = 28 and the CT value at 27 + 0 = 27.
     ''' </summary>
-    Private Start_Add As Integer = 27
+    Private Start_Add As Integer = CONFIG_PY1
 #End Region
 #Region "事件处理"
     ''' <summary>

@@ -3,7 +3,7 @@ Public Class Frm_Freq
     ''' Base slot in IndataConfig. Offsets +0 to +14 are this page's values; each of the four
     ''' switches owns three consecutive slots: enable, threshold, delay.
     ''' </summary>
-    Private Start_Add As Integer = 81
+    Private Start_Add As Integer = CONFIG_PY2
 
     Private Sub Frm_Freq_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' ReadWriteFlag 1 reloads the controls and 2 stores them. It is reset to 0 so a later

@@ -4,7 +4,7 @@ Public Class Frm_NonEssential
     ''' Base offset into IndataConfig. Each load uses three consecutive slots: enable flag,
     ''' threshold, then delay. Load1 uses 72, 73 and 74 (27+45 to 27+47).
     ''' </summary>
-    Dim Start_Add As Integer = 27
+    Dim Start_Add As Integer = CONFIG_PY1
 
     Private Sub Frm_NonEssential_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If ReadWriteFlag = ReadWriteSub.Read Then

@@ -103,7 +103,7 @@ Module MainF
         Dim compare As Boolean = False
 
         If Com_Hold Then Exit Function
-        If InitValue(0) = "HMP300-2" Or InitValue(0) = "JNPDJCA/JNPDJCB" Then
+        If InitValue(0) = MODULE_STR Or InitValue(0) = MODULE_EX Then
             Config_string_addr_init() '字符数据的写入字地址
             Dim i As Integer
             ' 0 ~ 26 写单个数据 27 ~ 80 写多个数据 常规数据
@@ -117,32 +117,32 @@ Module MainF
                 If ModConfig(i) <> IndataConfig(i) And CancelFlag <> 0 Then
                     ' Index ranges map to register blocks, for example index 27 goes to 1200,
                     ' index 100 to 1403 and index 200 to 4705.
-                    If i < 27 Then
+                    If i < CONFIG_PY1 Then
                         addr = 1000 + i
-                    ElseIf i < 81 Then
-                        addr = 1200 + i - 27
-                    ElseIf i < 97 Then
-                        addr = 1100 + i - 81
-                    ElseIf i < 131 Then
-                        addr = 1400 + i - 97
+                    ElseIf i < CONFIG_PY2 Then
+                        addr = 1200 + i - CONFIG_PY1
+                    ElseIf i < CONFIG_PY3 Then
+                        addr = 1100 + i - CONFIG_PY2
+                    ElseIf i < CONFIG_PY5 Then
+                        addr = 1400 + i - CONFIG_PY4
                         ' With RealTimeData(74) below 30 and RealTimeData(73) at 0, indices 127 to
                         ' 130 are skipped rather than written.
-                        If RealTimeData(74) < 30 And RealTimeData(73) = 0 Then
+                        If RealTimeData(74) < 30 And RealTimeData(73) = MODULE_TYPE Then
                             If i > 126 Then
                                 hx = True
                             End If
                         End If
-                    ElseIf i < 143 Then
-                        addr = 1300 + i - 131
-                    ElseIf i < 155 Then
-                        addr = 1600 + i - 143
-                    ElseIf i < 195 Then
-                        addr = 3000 + i - 155
-                    ElseIf i < 315 Then
-                        addr = 4700 + i - 195
+                    ElseIf i < CONFIG_PY6 Then
+                        addr = 1300 + i - CONFIG_PY5
+                    ElseIf i < CONFIG_PY7 Then
+                        addr = 1600 + i - CONFIG_PY6
+                    ElseIf i < CONFIG_PY8 Then
+                        addr = 3000 + i - CONFIG_PY7
+                    ElseIf i < CONFIG_PY9 Then
+                        addr = 4700 + i - CONFIG_PY8
                         ' With RealTimeData(74) below 14 and RealTimeData(73) at 0, the whole
                         ' block 195 to 314 is skipped.
-                        If RealTimeData(74) < 14 And RealTimeData(73) = 0 Then
+                        If RealTimeData(74) < 14 And RealTimeData(73) = MODULE_TYPE Then
                             hx = True
                         End If
 
@@ -270,7 +270,7 @@ Module MainF
 
             Case 3
                 ' Reads 188 live registers from address 0; the first nine also fill BitData.
-                If Not ReadWriteData(ModAddr, 3, 0, 188) Then
+                If Not ReadWriteData(ModAddr, 3, 0, RealData_PY1) Then
                     WorkNum = 0
                 Else
                     ReDim BitData(8)
@@ -283,19 +283,19 @@ Module MainF
                     ContorlType = RealTimeData(73)
                     ' RealTimeData(73) selects the model name: only 0 and 360 are recognised, and
                     ' any other value keeps the previous name.
-                    If RealTimeData(73) = 0 Then
-                        InitValue(0) = "HMP300-2"
-                        FrmMain.Text = "HMP300-2  " & MODULE_VERSION
-                    ElseIf RealTimeData(73) = 360 Then
-                        InitValue(0) = "JNPDJCA/JNPDJCB"
-                        FrmMain.Text = "JNPDJCA/JNPDJCB  " & MODULE_VERSION
+                    If RealTimeData(73) = MODULE_TYPE Then
+                        InitValue(0) = MODULE_STR
+                        FrmMain.Text = MODULE_STR & "  " & MODULE_VERSION
+                    ElseIf RealTimeData(73) = MODULE_TYPE_EX Then
+                        InitValue(0) = MODULE_EX
+                        FrmMain.Text = MODULE_EX & "  " & MODULE_VERSION
                     End If
                     Select Case Tag_treeview
                         Case &H110000
                         Case &H120000, &H121000
                             ' Only these two tree selections also read the 23 values at 9000 into
                             ' JZSJData.
-                            If Not ReadWriteData(ModAddr, 3, 9000, 23) Then
+                            If Not ReadWriteData(ModAddr, 3, 9000, JZ_PY1) Then
                                 WorkNum = 0
                             Else
                                 For i As Integer = 0 To 22
@@ -343,7 +343,7 @@ Module MainF
                     ContorlType = RealTimeData(73)
                     ' These entries of InitConfig are overwritten for good, and InitConfig is
                     ' copied into a fresh 315-entry InData before ReadConfig.
-                    If InitValue(0) = "HMP300-2" And RealTimeData(73) < 20 Then
+                    If InitValue(0) = MODULE_STR And RealTimeData(73) < 20 Then
                         ReDim InData(314)
                         InitConfig(72) = 0
                         InitConfig(74) = 5
@@ -356,7 +356,7 @@ Module MainF
                         InitConfig(79) = 110
                         InitConfig.CopyTo(InData, 0)
                     End If
-                    If InitValue(0) = "HMP300-2" And RealTimeData(73) < 18 Then
+                    If InitValue(0) = MODULE_STR And RealTimeData(73) < 18 Then
                         ReDim InData(314)
                         InitConfig(113) = 0
                         InitConfig(114) = 0
@@ -390,22 +390,22 @@ Module MainF
                         FrmMain.TreeView1.SelectedNode = FrmMain.TreeView1.Nodes(0)
                         FrmMain.ToolStripLabel4.Text = IIf(InitValue(1) = 1, "Current Module:", "当前模块：")
                         FrmMain.ToolStripLabel4.Visible = True
-                        If InitValue(0) <> "HMP300-2" Then
+                        If InitValue(0) <> MODULE_STR Then
                             FrmMain.HSM300MenuItem.Checked = True
                             FrmMain.RPU560MenuItem.Checked = False
                             FrmMain.HSM300MenuItem.PerformClick()
 
                         End If
-                        If RealTimeData(73) = 0 Then
-                            InitValue(0) = "HMP300-2"
-                            FrmMain.Text = "HMP300-2  " & MODULE_VERSION
-                        ElseIf RealTimeData(73) = 360 Then
-                            InitValue(0) = "JNPDJCA/JNPDJCB"
-                            FrmMain.Text = "JNPDJCA/JNPDJCB  " & MODULE_VERSION
+                        If RealTimeData(73) = MODULE_TYPE Then
+                            InitValue(0) = MODULE_STR
+                            FrmMain.Text = MODULE_STR & "  " & MODULE_VERSION
+                        ElseIf RealTimeData(73) = MODULE_TYPE_EX Then
+                            InitValue(0) = MODULE_EX
+                            FrmMain.Text = MODULE_EX & "  " & MODULE_VERSION
                         End If
-                        If RealTimeData(73) = 0 Then
+                        If RealTimeData(73) = MODULE_TYPE Then
                             FrmMain.ToolStripTextBox4.Text = IIf(InitValue(1) = 1, "HMP300-2 Module", "HMP300-2模块")
-                        ElseIf RealTimeData(73) = 360 Then
+                        ElseIf RealTimeData(73) = MODULE_TYPE_EX Then
                             FrmMain.ToolStripTextBox4.Text = IIf(InitValue(1) = 1, "JNPDJCA/JNPDJCB", "JNPDJCA/JNPDJCB")
                         End If
 
