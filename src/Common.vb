@@ -567,11 +567,7 @@ L1:
         Dim TstRecData As String = ""
         Dim Succeed As Boolean = False
         Dim NoteCome As Boolean = False
-        Dim Num As Int16 = 0
-        Dim Note() As String
-        Dim CommendAdd() As Integer
         Try
-            Note = New String(12) {}
             FileName = Application.StartupPath + "\fonts.h"
             FNum = FreeFile()
             FileOpen(FNum, FileName, OpenMode.Input)
@@ -599,15 +595,11 @@ L1:
                 End If
             Loop
             StrWord = "公共报警跳闸告保留过压欠缺相逆序频流功率返回电设置输出模块使能值延时监测交供式三四线两单二互感器变比额定满载口配通信失败发位有总无视在因数平均控制型号软件版本硬布年月日请入密码不用类语言选择简体中文英波特地址常开闭恢复厂标准门限期累计清除初级次自义未允许带预合百分据送机组状态源关主备远越停程待热燃油起动间隔安全怠速高暖正运行散得等稳负断转可编传池充温度力进气排涡轮冷却液消耗记录历史其他于紧急超丢低路指示默认参令检齿成滑周扩展效按键段修阻校秒遥旁翻左右确页音目最新条马达离后联阈作切换调方上下心点范围反向水加泵润事曲量第个列表始一直从帯项户静升降禁止灯试面板端辅助应答手垂快风响继叶窗车完毕脉冲故障名称滤前海淡空增轴承子绕当普循环颜色红绿黄异到盘连锁工泄漏箱馈雾浓偶采集缸金属颗粒探扫喷减阀飞差大扭矩境赖内外倒露剂含火防罩护谐畸背光倍固五六七八九十零甲乙丙丁戊己庚辛壬癸丑寅卯辰巳午申酉戌亥柴屏仪及站管理部接图励磁同步络绝缘脱扣系统拟艏艉侧推拖缆岸问询照明漆极赤橙青蓝紫舱室优先元瞬给对柜汇操装蒸汽救艇架顺启藏央杂舵套摇鳍废厨房折臂克吊伸缩绞锚底台楼驾驶居住航首灾实验生物恒放就移取投灭纵储船提错误抑黑卸绪非重要是激活节半蜂鸣已并释施原边桩腿荷求衡网由框长短区解收泊港产"
-            ReDim CommendAdd(0)
-            CommendAdd(0) = FNum
-            FileClose(CommendAdd)
+            FileClose(FNum)
 
         Catch ex As Exception
             MsgBox(Info(info_Text.字库不正确_请与厂家联系), MsgBoxStyle.Critical)
-            ReDim CommendAdd(0)
-            CommendAdd(0) = FNum
-            FileClose(CommendAdd)
+            FileClose(FNum)
         End Try
     End Sub
 
@@ -650,7 +642,6 @@ L1:
     '显示时间比如多少天多少时多少分多少秒
     Public Function DisTime(ByVal Sec As UInteger, Optional ByVal multiple As Decimal = 1) As String
         Dim Tmp_time As Decimal
-        Dim showTime() As String
         Tmp_time = multiple * Sec
         If Tmp_time < 60 Then
             Return Tmp_time & "s"
@@ -671,27 +662,11 @@ L1:
                 If ((Tmp_time Mod 3600) Mod 60) = 0 Then
                     Return Int(Tmp_time) \ 3600 & "h " & Int(Tmp_time Mod 3600) \ 60 & "min "
                 Else
-                    ReDim showTime(0 To 5)
-                    showTime(0) = Int(Tmp_time) \ 3600
-                    showTime(1) = "h "
-                    showTime(2) = Int(Tmp_time Mod 3600) \ 60
-                    showTime(3) = "min "
-                    showTime(4) = (Tmp_time Mod 3600) Mod 60
-                    showTime(5) = "s"
-                    Return String.Concat(showTime)
+                    Return Int(Tmp_time) \ 3600 & "h " & Int(Tmp_time Mod 3600) \ 60 & "min " & (Tmp_time Mod 3600) Mod 60 & "s"
                 End If
             End If
         Else
-            ReDim showTime(0 To 7)
-            showTime(0) = Int(Tmp_time) \ 86400
-            showTime(1) = "d "
-            showTime(2) = Int(Tmp_time Mod 86400) \ 3600
-            showTime(3) = "h "
-            showTime(4) = Int((Tmp_time Mod 86400) Mod 3600) \ 60
-            showTime(5) = "min "
-            showTime(6) = ((Tmp_time Mod 86400) Mod 3600) Mod 60
-            showTime(7) = "s"
-            Return String.Concat(showTime)
+            Return Int(Tmp_time) \ 86400 & "d " & Int(Tmp_time Mod 86400) \ 3600 & "h " & Int((Tmp_time Mod 86400) Mod 3600) \ 60 & "min " & ((Tmp_time Mod 86400) Mod 3600) Mod 60 & "s"
         End If
     End Function
     '改变语言

@@ -58,7 +58,6 @@ Public Class Frm_Current
 #Region "参数设置"
 
     Private Sub ReadValue()
-        Dim ex As Exception
         Try
             MyControl1.CTrackValue = Define.IndataConfig(Start_Add + 1)
             MyControl2.CTrackValue = Define.IndataConfig(Start_Add + 0)
@@ -90,7 +89,7 @@ Public Class Frm_Current
             MyControl5.CTrackValue = Define.IndataConfig(Start_Add + 38)
 
 
-        Catch ex
+        Catch ex As Exception
 
             ' If a read fails partway, the controls already assigned keep their new values and the
             ' rest keep their old ones.
@@ -99,7 +98,6 @@ Public Class Frm_Current
     End Sub
 
     Private Sub WriteValue()
-        Dim ex As Exception
         Try
             Define.IndataConfig(Start_Add + 1) = MyControl1.CTrackValue
             Define.IndataConfig(Start_Add + 0) = MyControl2.CTrackValue
@@ -120,7 +118,7 @@ Public Class Frm_Current
             Define.IndataConfig(Start_Add + 37) = MyControl6.CTrackValue
             Define.IndataConfig(Start_Add + 38) = MyControl5.CTrackValue
             Define.IndataConfig(Start_Add + 36) = IIf(CheckBox2.Checked, 1, 0)
-        Catch ex
+        Catch ex As Exception
             MsgBox(Me.Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
         End Try
     End Sub

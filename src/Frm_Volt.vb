@@ -26,10 +26,10 @@ Public Class Frm_Volt
         '电压
         Me.ComboBox1.Items.Clear()
         ' A value of 0 selects the Chinese list and 1 the English one.
-        If Define.InitValue(1) = CInt(0) Then
+        If Define.InitValue(1) = 0 Then
             Me.ComboBox1.Text = ParaSet.MainsType_C(0)
             Me.ComboBox1.Items.AddRange(ParaSet.MainsType_C)
-        ElseIf Define.InitValue(1) = CInt(1) Then
+        ElseIf Define.InitValue(1) = 1 Then
             Me.ComboBox1.Text = ParaSet.MainsType_E(0)
             Me.ComboBox1.Items.AddRange(ParaSet.MainsType_E)
         End If
@@ -104,7 +104,6 @@ Public Class Frm_Volt
             CheckBox104.Checked = Define.IndataConfig(Start_Add + 14) <> 0
 
             MyControl7.CTrackValue_init = CDbl(Format(MyControl1.CTrackValue, "0"))
-            Dim dd As UShort = Define.IndataConfig(Start_Add + 22)
             MyControl7.CTrackValue = Define.IndataConfig(Start_Add + 22)
             MyControl6.CTrackValue = Define.IndataConfig(Start_Add + 23)
             CheckBox4.Checked = Define.IndataConfig(Start_Add + 21) <> 0

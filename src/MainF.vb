@@ -79,13 +79,10 @@ Module MainF
             Config_To_String(1)
             ReadConfig = True
         End If
-        For i As Integer = 0 To IndataConfig.Length - 1
-        Next
 
     End Function
 
     Private Sub Config_string_addr_init()
-        Dim i As UShort = 0
         Config_string_addr(0) = IndataConfig(155)
         Config_string_addr(1) = IndataConfig(165)
 
@@ -171,7 +168,7 @@ Module MainF
                     End If
 
                 ElseIf CancelFlag = 0 Then
-                    compare = 0
+                    compare = False
                     FrmMain.ToolStripProgressBar1.Visible = False
                     FrmMain.Button1.Visible = False
                     Exit Function
@@ -184,7 +181,7 @@ Module MainF
         Else
         End If
         If FrmMain.ToolStripProgressBar1.Value = 100 Then
-            compare = 1
+            compare = True
         End If
         FrmMain.ToolStripProgressBar1.Visible = False
         FrmMain.Button1.Visible = False
@@ -226,7 +223,7 @@ Module MainF
 
                             If m = 0 Then
                                 COM.BaudRate = 9600
-                                InitValue(3) = CStr(9600)
+                                InitValue(3) = "9600"
                                 COM.DataBits = 8
                                 COM.StopBits = IO.Ports.StopBits.Two
 
@@ -234,7 +231,7 @@ Module MainF
                                 If (ReadWriteData(ModAddr, 3, 1000, 1)) Then Exit For
                             ElseIf m = 1 Then
                                 COM.BaudRate = 19200
-                                InitValue(3) = CStr(19200)
+                                InitValue(3) = "19200"
                                 COM.DataBits = 8
                                 COM.StopBits = IO.Ports.StopBits.Two
 
@@ -242,7 +239,7 @@ Module MainF
                                 If (ReadWriteData(ModAddr, 3, 1000, 1)) Then Exit For
                             ElseIf m = 2 Then
                                 COM.BaudRate = 38400
-                                InitValue(3) = CStr(38400)
+                                InitValue(3) = "38400"
                                 COM.DataBits = 8
                                 COM.StopBits = IO.Ports.StopBits.Two
 
