@@ -735,7 +735,6 @@ L1:
     Function Get_Str_Name(ByVal str_Num As Integer, Optional ByVal Config_flag As Byte = 0) As String
         Dim i As Byte
         Dim StrNum0 As UInt16     '字库值
-        Dim StrNum1 As UInt16     '字库值
         Dim StrIndex As UInt16    '字库值
         Dim str_Data As UInt16    '数据寄存器值
         Get_Str_Name = ""

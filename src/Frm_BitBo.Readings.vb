@@ -9,7 +9,6 @@ Partial Public Class Frm_BitBo
     ''' the timer.
     ''' </summary>
     Private Sub Frm_BitBo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ua As UInt16
         ' Enabling the timer before the panels are set up is harmless. Tick is raised on the UI
         ' thread, so the first refresh cannot run until Load returns.
         Timer1.Enabled = True
